@@ -407,20 +407,20 @@ Public Class Form1
         ' обработка щелчка по кнопке выдачи альтернативного решения
         alt = Not alt ' если вызывается первый раз, то выводится альтернативное решение
         ' Only angle, arc, height and the two areas differ between the solutions; diameter, chord,
-        ' circumference and circle area are shared. These values are written with the default
-        ' conversion, not the udRound format.
+        ' circumference and circle area are shared.
+        Dim str As String = "F" & udRound.Value
         If alt Then ' если выводится альтернативное решение, произведена замена угла, длины дуги, высоты сегмента, площадей сегмента и сектора
-            tbAngle.Text = angle1Grad
-            tbArc.Text = arc1
-            tbHeight.Text = heigt1
-            tbSectorArea.Text = sectorArea1
-            tbSegmentArea.Text = segmentArea1
+            tbAngle.Text = angle1Grad.ToString(str)
+            tbArc.Text = arc1.ToString(str)
+            tbHeight.Text = heigt1.ToString(str)
+            tbSectorArea.Text = sectorArea1.ToString(str)
+            tbSegmentArea.Text = segmentArea1.ToString(str)
         Else ' возврат значений первого (первичного) решения
-            tbAngle.Text = angleGrad
-            tbArc.Text = arc
-            tbHeight.Text = heigt
-            tbSectorArea.Text = sectorArea
-            tbSegmentArea.Text = segmentArea
+            tbAngle.Text = angleGrad.ToString(str)
+            tbArc.Text = arc.ToString(str)
+            tbHeight.Text = heigt.ToString(str)
+            tbSectorArea.Text = sectorArea.ToString(str)
+            tbSegmentArea.Text = segmentArea.ToString(str)
         End If
         Figure.Draw(Nothing) ' перерисовка фигуры
     End Sub
@@ -474,6 +474,7 @@ Public Class Form1
         Next
         ' Enables the rounding refresh and label highlighting.
         resultReady = True
+        alt = False
         Figure.Draw(Nothing) ' рисуем геометрическую фигуру
     End Sub
 

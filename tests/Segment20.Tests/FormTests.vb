@@ -81,6 +81,25 @@ Public Class FormTests
         Assert.Equal(Color.White.ToArgb(), Pixel(20, 140))
     End Sub
 
+    <Fact>
+    Public Sub AlternativeSolutionTogglesSegmentsInRoundingFormat()
+        form.rb1.Checked = True
+        form.tbDiameter.Text = "2"
+        form.tbChord.Text = "1,4142"
+        form.btnCalculate.PerformClick()
+        Assert.True(form.btnAltSolution.Visible)
+        Dim changed = Function() {form.tbAngle.Text, form.tbArc.Text, form.tbHeight.Text, form.tbSegmentArea.Text, form.tbSectorArea.Text}
+        Dim major = {"270,001", "4,712", "1,707", "2,856", "2,356"}
+        form.btnAltSolution.PerformClick()
+        Assert.Equal(major, changed())
+        form.btnAltSolution.PerformClick()
+        Assert.Equal({"89,999", "1,571", "0,293", "0,285", "0,785"}, changed())
+        form.btnAltSolution.PerformClick()
+        form.btnCalculate.PerformClick()
+        form.btnAltSolution.PerformClick()
+        Assert.Equal(major, changed())
+    End Sub
+
     <Theory>
     <InlineData(0, 0, 1, 0, "")>
     <InlineData(0, 0, 1, 1, "0")>
