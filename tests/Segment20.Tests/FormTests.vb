@@ -169,4 +169,10 @@ Public Class FormTests
         form.btnClear.PerformClick()
         Assert.All(Texts(), Sub(text) Assert.Equal("", text))
     End Sub
+
+    <Fact>
+    Public Sub HelpFileIsCompiledBesideProgram()
+        Dim file = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Segment_20.Form1).Assembly.CodeBase).LocalPath), "SegmentHelp.chm")
+        Assert.Equal("ITSF", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(file), 0, 4))
+    End Sub
 End Class
