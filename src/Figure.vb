@@ -69,6 +69,7 @@ Module Figure
             ' itself.
             segmentPath.CloseFigure()
             gr.FillPath(mainBrush, segmentPath)
+            segmentPath.Dispose()
         End If
 
         ' ----- draw the picked element.
@@ -117,6 +118,7 @@ Module Figure
             End If
             segmentPath.CloseFigure()
             gr.FillPath(pickBrush, segmentPath)
+            segmentPath.Dispose()
 
         ElseIf pick Is Form1.lbSectorArea Then
             Dim segmentPath = New Drawing2D.GraphicsPath
@@ -133,6 +135,7 @@ Module Figure
 
             segmentPath.CloseFigure()
             gr.FillPath(pickBrush, segmentPath)
+            segmentPath.Dispose()
 
         End If
 

@@ -427,12 +427,12 @@ Public Class Form1
 
     ''' <summary>
     ''' Returns the positive value, or −1 after a message and focus on the box when the field is
-    ''' empty, the number is zero or negative, or it exceeds limit. A limit of 0 means no upper
-    ''' bound. Callers test for a negative result, which a valid value never gives.
+    ''' empty or holds no number, the number is zero or negative, or it exceeds limit. A limit of
+    ''' 0 means no upper bound. Callers test for a negative result, which a valid value never gives.
     ''' </summary>
     Public Function GetValue(tb As TextBox, Optional limit As Double = 0) As Double
         ' функция возвращает положительное введённое вещественное число, или -1 при ошибке
-        If tb.Text = Nothing Then ' проверка заполнения поля
+        If tb.Text = Nothing OrElse Not IsNumeric(tb.Text) Then ' проверка заполнения поля числом
             MessageBox.Show("Введите число!", "Ошибка во входных данных", MessageBoxButtons.OK, MessageBoxIcon.None)
             tb.Focus()
             Return -1

@@ -104,6 +104,7 @@ Public Class FormTests
     <InlineData(0, 0, 1, 0, "")>
     <InlineData(0, 0, 1, 1, "0")>
     <InlineData(1, 0, 2, 2, "3")>
+    <InlineData(0, 0, 1, 0, ",")>
     Public Sub WrongInputShowsMessageAndCalculatesNothing(pair As Integer, first As Integer, second As Integer, wrong As Integer, text As String)
         Calculate(CType(form.GroupBox1.Controls("rb" & pair), RadioButton), first, second)
         Dim before = Texts()
