@@ -95,10 +95,10 @@ Module Figure
             End If
         ElseIf pick Is Form1.lbHeight Then
             If Form1.alt Then
-                ' 260 is the bottom edge of the circle (CANVAS - MARGIN), and 20 is the top edge.
-                gr.DrawLine(pickPen, xc, y02, xc, 260)
+                ' CANVAS - MARGIN is the bottom edge of the circle, and MARGIN is the top edge.
+                gr.DrawLine(pickPen, xc, y02, xc, CANVAS - MARGIN)
             Else
-                gr.DrawLine(pickPen, xc, y02, xc, 20)
+                gr.DrawLine(pickPen, xc, y02, xc, MARGIN)
             End If
 
         ElseIf pick Is Form1.lbCircuit Then
