@@ -32,7 +32,6 @@ Module Figure
         ' The chord is centred horizontally; chord 5 at scale 24 gives x1 = 80 and x2 = 200.
         Dim x1 As Single = (CANVAS - Form1.chord * scale) / 2
         Dim x2 As Single = (CANVAS + Form1.chord * scale) / 2
-        Dim y2 As Single = y02
 
         ' describe the height line (circle center)
 
@@ -45,9 +44,9 @@ Module Figure
         ' ----- draw the measured figure:
 
         gr.DrawEllipse(mainPen, x0, y0, size, size)
-        gr.DrawLine(mainPen, x1, y02, x2, y2)
+        gr.DrawLine(mainPen, x1, y02, x2, y02)
         gr.DrawLine(mainPen, xc, yc, x1, y02)
-        gr.DrawLine(mainPen, xc, yc, x2, y2)
+        gr.DrawLine(mainPen, xc, yc, x2, y02)
 
         ' ----- draw a segment area:
 
@@ -130,7 +129,7 @@ Module Figure
                 segmentPath.AddArc(x0, y0, size, size, 270 - angle / 2, angle)
                 ' The arc ends at the other chord end, and closing the figure returns to the arc
                 ' start through the centre, giving a sector.
-                segmentPath.AddLine(x2, y2, xc, yc)
+                segmentPath.AddLine(x2, y02, xc, yc)
             End If
 
             segmentPath.CloseFigure()
