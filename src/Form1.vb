@@ -35,7 +35,6 @@ Public Class Form1
     Dim x1 As Double ' значение уравнения
     Dim z As Double ' прошлое значение уравнения
     Dim z1 As Double ' текущее значение уравнения
-    Dim c As Char
 
     Dim colorOn As Color = Color.White
     Dim colorOff As Color = SystemColors.GradientInactiveCaption
@@ -485,10 +484,9 @@ Public Class Form1
 
     Private Sub Form1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' обработка нажатия клавиши Enter
-        Dim c As Char = e.KeyChar
         ' KeyPreview is on, so the form sees Enter before the focused control and turns it into
         ' Tab, moving to the next field.
-        If Asc(c) = Keys.Enter Then SendKeys.Send("{TAB}")
+        If Asc(e.KeyChar) = Keys.Enter Then SendKeys.Send("{TAB}")
     End Sub
 
     Private Sub tbInput_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tbDiameter.KeyPress, tbArc.KeyPress, tbChord.KeyPress, tbAngle.KeyPress, tbHeight.KeyPress
