@@ -494,7 +494,7 @@ Public Class Form1
         Dim c As Char = e.KeyChar
         ' Only digits, backspace and a single comma get through. A period is dropped and a comma
         ' is sent in its place, unless one is already present.
-        If Char.IsDigit(c) = False AndAlso c <> Microsoft.VisualBasic.ChrW(8) Then
+        If Char.IsDigit(c) = False AndAlso c <> ControlChars.Back Then
             Dim tb As TextBox = sender
             If Asc(c) = 44 Then ' запятая
                 If tb.Text.Contains(",") Then e.Handled = True
