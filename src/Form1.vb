@@ -431,7 +431,7 @@ Public Class Form1
     ''' </summary>
     Public Function GetValue(tb As TextBox, Optional limit As Double = 0) As Double
         ' функция возвращает положительное введённое вещественное число, или -1 при ошибке
-        If tb.Text = Nothing OrElse Not IsNumeric(tb.Text) Then ' проверка заполнения поля числом
+        If Not IsNumeric(tb.Text) Then ' проверка заполнения поля числом
             MessageBox.Show("Введите число!", "Ошибка во входных данных", MessageBoxButtons.OK, MessageBoxIcon.None)
             tb.Focus()
             Return -1
